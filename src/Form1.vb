@@ -40,26 +40,26 @@ Public Class Form1
     End Sub
     Private Sub btnMod_Click(sender As Object, e As EventArgs) Handles btnMod.Click
         tbHasil2.Text = tbHasil.Text
-        ' Converting the text to Double throws InvalidCastException when the box is empty.
-        firstNumber = tbHasil.Text
+        ' An empty box counts as 0.
+        firstNumber = If(tbHasil.Text = "", 0, CDbl(tbHasil.Text))
         opern = "%"
         tbHasil.Text = ""
     End Sub
     Private Sub btnPlus_Click(sender As Object, e As EventArgs) Handles btnPlus.Click
         tbHasil2.Text = tbHasil.Text
-        firstNumber = tbHasil.Text
+        firstNumber = If(tbHasil.Text = "", 0, CDbl(tbHasil.Text))
         opern = "+"
         tbHasil.Text = ""
     End Sub
     Private Sub btnMinus_Click(sender As Object, e As EventArgs) Handles btnMinus.Click
         tbHasil2.Text = tbHasil.Text
-        firstNumber = tbHasil.Text
+        firstNumber = If(tbHasil.Text = "", 0, CDbl(tbHasil.Text))
         opern = "-"
         tbHasil.Text = ""
     End Sub
     Private Sub btnCross_Click(sender As Object, e As EventArgs) Handles btnCross.Click
         tbHasil2.Text = tbHasil.Text
-        firstNumber = tbHasil.Text
+        firstNumber = If(tbHasil.Text = "", 0, CDbl(tbHasil.Text))
         opern = "*"
         tbHasil.Text = ""
     End Sub
@@ -68,7 +68,7 @@ Public Class Form1
     End Sub
     Private Sub btnDivision_Click(sender As Object, e As EventArgs) Handles btnDivision.Click
         tbHasil2.Text = tbHasil.Text
-        firstNumber = tbHasil.Text
+        firstNumber = If(tbHasil.Text = "", 0, CDbl(tbHasil.Text))
         opern = "/"
         tbHasil.Text = ""
     End Sub
@@ -95,7 +95,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnEquals_Click(sender As Object, e As EventArgs) Handles btnEquals.Click
-        secondNumber = tbHasil.Text
+        secondNumber = If(tbHasil.Text = "", 0, CDbl(tbHasil.Text))
         ' If no operator has been pressed, no case matches and the text stays as entered.
         Select Case opern
             Case "+"

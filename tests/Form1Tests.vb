@@ -53,6 +53,7 @@ Public Class Form1Tests
     <InlineData("btnMod", "1")>
     Public Sub OperatorThenEqualsShowsResultInBothDisplays(operatorKey As String, result As String)
         Assert.Equal(result & "|" & result, Press("btn7", operatorKey, "btn2", "btnEquals"))
+        Assert.Equal("|2", Press("btnClear", operatorKey, "btn2"))
     End Sub
 
     <Fact>
@@ -86,6 +87,7 @@ Public Class Form1Tests
         Assert.Equal("4|4", Press("btn4", "btnEquals"))
         Assert.Equal("8|8", Press("btnClear", "btn5", "btnPlus", "btn3", "btnEquals"))
         Assert.Equal("13|13", Press("btnEquals"))
+        Assert.Equal("13|13", Press("btnPlus", "btnEquals"))
     End Sub
 
     <Fact>

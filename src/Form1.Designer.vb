@@ -43,7 +43,7 @@ Partial Class Form1
         Me.btnEquals = New System.Windows.Forms.Button()
         Me.btnMod = New System.Windows.Forms.Button()
         Me.tbHasil2 = New System.Windows.Forms.TextBox()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.btnBackspace = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'tbHasil
@@ -253,15 +253,15 @@ Partial Class Form1
         Me.tbHasil2.TabIndex = 19
         Me.tbHasil2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'Button1
+        'btnBackspace
         '
-        Me.Button1.Font = New System.Drawing.Font("Orbitron", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.Location = New System.Drawing.Point(222, 541)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(80, 68)
-        Me.Button1.TabIndex = 20
-        Me.Button1.Text = " ⌫"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnBackspace.Font = New System.Drawing.Font("Orbitron", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnBackspace.Location = New System.Drawing.Point(222, 541)
+        Me.btnBackspace.Name = "btnBackspace"
+        Me.btnBackspace.Size = New System.Drawing.Size(80, 68)
+        Me.btnBackspace.TabIndex = 20
+        Me.btnBackspace.Text = " ⌫"
+        Me.btnBackspace.UseVisualStyleBackColor = True
         '
         'Form1
         '
@@ -269,7 +269,7 @@ Partial Class Form1
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.ClientSize = New System.Drawing.Size(419, 644)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btnBackspace)
         Me.Controls.Add(Me.tbHasil2)
         Me.Controls.Add(Me.btnMod)
         Me.Controls.Add(Me.btnEquals)
@@ -318,5 +318,5 @@ Partial Class Form1
     Friend WithEvents btnMod As Button
     Friend WithEvents tbHasil2 As TextBox
     Friend WithEvents btn1 As Button
-    Friend WithEvents Button1 As Button
+    Friend WithEvents btnBackspace As Button
 End Class

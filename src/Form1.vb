@@ -72,7 +72,7 @@ Public Class Form1
         opern = "/"
         tbHasil.Text = ""
     End Sub
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub btnBackspace_Click(sender As Object, e As EventArgs) Handles btnBackspace.Click
         tbHasil.Focus()
         ' The caret goes to the end first, so the backspace removes the last character; Focus
         ' comes first because SendKeys types into whichever control has focus.

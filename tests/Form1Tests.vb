@@ -67,7 +67,7 @@ Public Class Form1Tests
         Press("btn1", "btn2")
         form.Activate()
         Application.DoEvents()
-        Press("Button1")
+        Press("btnBackspace")
         For i = 1 To 20
             Application.DoEvents()
             Threading.Thread.Sleep(50)
